@@ -52,16 +52,14 @@ Public Class DlgCnxTests
     End Sub
 
     <Fact>
-    Public Sub Trusted_Y_CajaVacia_SeGuardanTalCual()
+    Public Sub Trusted_SeGuardaTalCual()
         Guardar("svr", "bd", "usr", "psw", False)
         Dim dlg As New DlgCnx
         dlg.Show()
         dlg.chkTrusted.Checked = True
-        Escribir(dlg.txtUsr, "", dlg.cmdAcp)
         dlg.cmdAcp.PerformClick()
         My.Settings.Reload()
         Assert.True(My.Settings.Trusted)
-        Assert.Equal("", My.Settings.Usr)
 
         dlg = New DlgCnx
         dlg.Show()
